@@ -33,34 +33,34 @@ Partial Class Form19
         '
         Me.Label1.Location = New System.Drawing.Point(20, 23)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(190, 25)
+        Me.Label1.Size = New System.Drawing.Size(210, 25)
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "New Passcode"
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(220, 20)
+        Me.TextBox1.Location = New System.Drawing.Point(240, 20)
         Me.TextBox1.MaxLength = 4
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
-        Me.TextBox1.Size = New System.Drawing.Size(110, 27)
+        Me.TextBox1.Size = New System.Drawing.Size(90, 27)
         Me.TextBox1.TabIndex = 2
         '
         'Label2
         '
         Me.Label2.Location = New System.Drawing.Point(20, 63)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(190, 25)
+        Me.Label2.Size = New System.Drawing.Size(210, 25)
         Me.Label2.TabIndex = 3
         Me.Label2.Text = "Confirm New Passcode"
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(220, 60)
+        Me.TextBox2.Location = New System.Drawing.Point(240, 60)
         Me.TextBox2.MaxLength = 4
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
-        Me.TextBox2.Size = New System.Drawing.Size(110, 27)
+        Me.TextBox2.Size = New System.Drawing.Size(90, 27)
         Me.TextBox2.TabIndex = 4
         '
         'Button1
