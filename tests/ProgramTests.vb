@@ -48,7 +48,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub Form19_sets_the_first_passcode_and_Form18_writes_it()
         Dim d As String = Drive("\norleto_setting.ini", "73111010010000011220000010000027SECURE0109150000001010020030040")
-        Run(d, "285 33", "1111", "285 73", "2222", "176 120", "key Return",
+        Run(d, "285 33", "1111", "285 73", "2222", "176 120", "key Escape",
             "285 33", "key ctrl+a", "5678", "285 73", "key ctrl+a", "5678", "176 120", "333 640")
         Assert.Equal("73111010010000011220000010000027SECURE0109150000001058069076087", Read(d, "\norleto_setting.bak"))
         Assert.Equal("E220000010000027 T09150000001058069076087", Mid(Read(d, "\date_time.cfg"), 20))
@@ -57,7 +57,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub Form20_changes_the_passcode_only_for_the_right_one_and_keeps_Form18s_choices()
         Dim d As String = Drive("\norleto_setting.ini", "73111010010000011220000010000027SECURE0109150000001118629036547")
-        Run(d, "341 121", "603 405", "285 33", "1111", "285 73", "9999", "285 113", "9999", "176 160", "key Return",
+        Run(d, "341 121", "603 405", "285 33", "1111", "285 73", "9999", "285 113", "9999", "176 160", "key Escape",
             "285 33", "key ctrl+a", "1234", "285 73", "key ctrl+a", "4321", "285 113", "key ctrl+a", "4321", "176 160", "333 640")
         Assert.Equal("73111010010000011200000010000027SECURE0109150000001148639026517", Read(d, "\norleto_setting.bak"))
         Assert.Equal("E200000010000027 T09150000001148639026517", Mid(Read(d, "\date_time.cfg"), 20))
