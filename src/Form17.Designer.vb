@@ -547,7 +547,6 @@ Partial Class Form17
         '
         'Frame12
         '
-        Me.Frame12.Controls.Add(Me.Frame21)
         Me.Frame12.Controls.Add(Me.Frame15)
         Me.Frame12.Controls.Add(Me.PictureBox1)
         Me.Frame12.Controls.Add(Me.Option14)
@@ -566,7 +565,7 @@ Partial Class Form17
         Me.Frame21.Controls.Add(Me.Option32)
         Me.Frame21.Controls.Add(Me.Option31)
         Me.Frame21.Font = New System.Drawing.Font("맑은 고딕 Semilight", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
-        Me.Frame21.Location = New System.Drawing.Point(0, 0)
+        Me.Frame21.Location = New System.Drawing.Point(417, 261)
         Me.Frame21.Name = "Frame21"
         Me.Frame21.Size = New System.Drawing.Size(242, 155)
         Me.Frame21.TabIndex = 14
@@ -671,6 +670,7 @@ Partial Class Form17
         Me.ClientSize = New System.Drawing.Size(674, 614)
         Me.Controls.Add(Me.frame14)
         Me.Controls.Add(Me.Frame13)
+        Me.Controls.Add(Me.Frame21)
         Me.Controls.Add(Me.Frame12)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label2)

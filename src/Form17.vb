@@ -910,7 +910,7 @@ Public Class Form17
         Else
             time_eq_16 = "0"
         End If
-        Dim time_eq_28 As String = "0"
+        Dim time_eq_28 As String = "00"
 
         Dim combo1_compare As String
         Dim compare_minute As String

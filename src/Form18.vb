@@ -806,7 +806,7 @@ Public Class Form18
             g = "1" : h = "6" : w = "0" : Search1 = "5"
         End If
 
-        D = "0"
+        D = "00"
 
         ' D takes Combo1's text only when it is a two-digit hour from "00" to "23".
         For i = 0 To 23
