@@ -1,5 +1,6 @@
 ''' <summary>
-''' The program as a whole: its start, Form1's choice of form, and the forms it was missing.
+''' The program as a whole: its start, Form1's clock, and the forms it was missing. Form1's choice
+''' of each model form is tested with that form's job (FormTests).
 ''' </summary>
 Public Class ProgramTests
 
@@ -13,7 +14,7 @@ Public Class ProgramTests
                 Application.DoEvents()
                 Threading.Thread.Sleep(100)
             Next
-            Assert.Matches("^\d{4}/\d\d/\d\d \d\d:\d\d:\d\d$", clock.Controls("Label1").Text)
+            Assert.Matches("^\d{4}/\d\d/\d\d \d\d:\d\d:\d\d$", clock.Label1.Text)
         End Using
 
         Dim before As Date = Now.AddSeconds(-1)
@@ -23,12 +24,8 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Form1_opens_the_form_for_the_board_or_stays_the_clock()
-        Dim d As String = Drive("\norleto_setting.ini", "20110000000000100230000000000100V1.23_ELEVATOR_")
-        Run(d, "237 397")
-        Assert.Equal("E23000000000010", Mid(Read(d, "\date_time.cfg"), 20))
-
-        d = Drive("\norleto_setting.ini", "74111010010000011220000010000027NOFORM0109150000001118629036547")
+    Public Sub Form1_stays_the_clock_for_a_line_it_has_no_form_for()
+        Dim d As String = Drive("\norleto_setting.ini", "74111010010000011220000010000027NOFORM0109150000001118629036547")
         Run(d, "180 174")
         Assert.Equal(19, Read(d, "\date_time.cfg").Length)
         Assert.Null(Read(d, "\norleto_setting.bak"))
@@ -36,7 +33,7 @@ Public Class ProgramTests
 
     <Fact>
     Public Sub Form2_opens_Form3_unless_a_Form4_group_is_offered()
-        Dim d As String = Drive("\norleto_setting.ini", "0020300000000000034210001000010-V1.02 TESTUNIT2")
+        Dim d As String = Drive("\norleto_setting.ini", "1020300000000000034210001000010-V1.02 TESTUNIT2")
         Run(d, "303 473")
         Assert.Equal("E30200000000010", Mid(Read(d, "\date_time.cfg"), 20))
 

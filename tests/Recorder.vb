@@ -56,7 +56,10 @@ Module Recorder
         Return False
     End Function
 
-    Private Function Xdotool(ByVal arguments As String) As String
+    ''' <summary>
+    ''' Runs xdotool with the arguments and returns what it printed.
+    ''' </summary>
+    Function Xdotool(ByVal arguments As String) As String
         Dim info As New ProcessStartInfo("xdotool", arguments)
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
