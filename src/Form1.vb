@@ -66,8 +66,8 @@ Public Class Form1
         checksumF_check = checksumS + checksumT + checksumFi + checksumSi
         Dim checksumS_check_2 As String = checksumS_check + checksumT_check + checksumFi_check + checksumSi_check
 
-        ' boardnum is one character from column 1. Cases 0 to 9 compare it as a number, and the
-        ' letter cases compare it as text, with upper and lower case listed separately.
+        ' boardnum is one character from column 1. All cases compare it as text (0 to 9 as
+        ' "0" to "9"), with upper and lower case letters listed separately.
         Select Case boardnum
             Case 0 'standard
                 Me.Hide()

@@ -92,7 +92,7 @@ Public Class Form12
 
         TextBox1.Text = String_BNo
 
-        ' The one-character value is compared with numeric cases, so it is converted to a number.
+        ' The one-character value is compared with the Case numbers as text.
         ' Codes 8 and 9 disable choices instead of hiding them.
         Select Case recmode
             Case 0

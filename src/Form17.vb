@@ -395,32 +395,32 @@ Public Class Form17
                 Combo2.Location = New System.Drawing.Point(292, 57)
             Case 1
 
-                ' Values 0 to 5 are display themes, shown in Frame12 with the 12h/24h frame. 6 and
-                ' 7 are the loop recording choices in Frame21.
+                ' Values 0 to 5 are display themes, shown in Frame12 with the 12h/24h frame unless
+                ' time_eq_1 hid it. 6 and 7 are the loop recording choices in Frame21.
                 Select Case time_eq_31
                     Case 0
                         Frame12.Visible = True
-                        Frame15.Visible = True
+                        Frame15.Visible = time_eq_1 <> "1"
                         Frame21.Visible = False
                     Case 1
                         Frame12.Visible = True
-                        Frame15.Visible = True
+                        Frame15.Visible = time_eq_1 <> "1"
                         Frame21.Visible = False
                     Case 2
                         Frame12.Visible = True
-                        Frame15.Visible = True
+                        Frame15.Visible = time_eq_1 <> "1"
                         Frame21.Visible = False
                     Case 3
                         Frame12.Visible = True
-                        Frame15.Visible = True
+                        Frame15.Visible = time_eq_1 <> "1"
                         Frame21.Visible = False
                     Case 4
                         Frame12.Visible = True
-                        Frame15.Visible = True
+                        Frame15.Visible = time_eq_1 <> "1"
                         Frame21.Visible = False
                     Case 5
                         Frame12.Visible = True
-                        Frame15.Visible = True
+                        Frame15.Visible = time_eq_1 <> "1"
                         Frame21.Visible = False
                     Case 6
                         Frame12.Visible = False
@@ -930,7 +930,7 @@ Public Class Form17
 
         Next
 
-        compare_minute = "0"
+        compare_minute = "00"
 
         ' Only multiples of 5 can match here, because Combo2 holds nothing else.
         For total_min As Integer = 0 To 59

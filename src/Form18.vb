@@ -270,7 +270,7 @@ Public Class Form18
         Combo3.Items.Insert(3, "10")
         Combo3.Items.Insert(4, "20")
 
-        ' The one-character field is compared numerically. It selects which quality options this
+        ' The one-character field is compared as text. It selects which quality options this
         ' device offers: 0 hides the whole frame, and 8 and 9 disable options instead of hiding
         ' them. Any other value shows the message and End stops the program at once.
         Select Case txt_Mode
@@ -819,7 +819,7 @@ Public Class Form18
             If Combo1.Text = Date_time Then D = Date_time ' 20.01
         Next i
 
-        E_Min = "0" '20.01
+        E_Min = "00" '20.01
         ' The loop covers every minute, but Combo2 only offers multiples of 5.
         For i = 0 To 59
             If i < 10 Then

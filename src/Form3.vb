@@ -108,9 +108,8 @@ Public Class Form3
         TextBox1.Text = A1
 
 
-        ' Each one-character string is compared with an Integer, so it is converted to a number
-        ' first. A non-digit or an empty string from a short line raises a conversion error
-        ' instead of reaching Case Else.
+        ' Each one-character string is compared with the Case numbers as text, so a non-digit or
+        ' an empty string from a short line reaches Case Else.
         Select Case A2
 
             Case 0

@@ -130,7 +130,7 @@ Public Class Form4
         FileClose(1)
 
         TextBox1.Text = filename
-        ' Each flag is compared as a number. A digit with no matching Case shows the error, and
+        ' Each flag is compared as text. A character with no matching Case shows the error, and
         ' End stops the application at once. Disabling an option does not clear its check: if the
         ' stored value below selects it, it stays selected and Button1 writes it.
         Select Case a1
