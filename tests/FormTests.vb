@@ -69,6 +69,7 @@ Public Class FormTests
             Assert.Equal("Long time recording", Hovered(f, f.ToolTip1, f.Combo1))
             Assert.DoesNotContain("  LP", f.Combo1.Items.Cast(Of String)())
         End Using
+        Application.DoEvents()
     End Sub
 
     ''' <summary>

@@ -16,6 +16,7 @@ Public Class ProgramTests
             Next
             Assert.Matches("^\d{4}/\d\d/\d\d \d\d:\d\d:\d\d$", clock.Label1.Text)
         End Using
+        Application.DoEvents()
 
         Dim before As Date = Now.AddSeconds(-1)
         Assert.True(Run(d, "180 174"))

@@ -4,6 +4,10 @@
 ''' </summary>
 Module Recorder
 
+    ' The tests' own forms need the display; it is opened once, by the first test, before any
+    ' program is started.
+    Private ReadOnly Screen As Drawing.Rectangle = SystemInformation.VirtualScreen
+
     ''' <summary>
     ''' A new scratch folder holding the given files, as name and content pairs.
     ''' </summary>
@@ -43,6 +47,8 @@ Module Recorder
                 Dim windows() As String = Xdotool("search --onlyvisible --name ""date_time.cfg Creator""").Split(New Char() {ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
                 Xdotool("mousemove --window " & windows(windows.Length - 1) & " " & s & " click 1")
             ElseIf s.StartsWith("key ") Then
+                ' With no window manager, a key reaches only a window that has the focus.
+                Xdotool("search --onlyvisible --maxdepth 1 --name ""date_time.cfg Creator|timesetup|Warning"" windowfocus %@")
                 Xdotool(s)
             Else
                 Xdotool("type " & s)
