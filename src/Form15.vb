@@ -495,12 +495,11 @@ Public Class Form15
                 End
         End Select
         ' When both the MIC and LED rows are hidden, the frame, button and form move up by 57
-        ' pixels to close the empty row. The string values convert implicitly to the numeric
-        ' properties.
+        ' pixels to close the empty row.
         If cfgdata12 = 0 AndAlso cfgdata13 = 0 Then
-            Frame10.Top = "367"
-            Button1.Top = "482"
-            Me.Height = "594"
+            Frame10.Top = 367
+            Button1.Top = 482
+            Me.Height = 594
 
         End If
 
@@ -508,10 +507,10 @@ Public Class Form15
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim FileNum As Integer, cfgFName As String
         Dim ipDataList5 As String
-        Dim ver As String
-        Dim eva As String, lang As String, cfgdata2 As String, cfgdata3 As String, krem As String, batout As String, vol As String
-        Dim cfgdata4 As String, cfgdata5 As String, cfgdata6 As String, cfgdata7 As String, cfgdata8 As String, cfgdata9 As String, cfgdata10 As String
-        Dim AllData As String, temp02 As String
+        Dim head As String
+        Dim tail As String, lang As String, cfgdata19 As String, cfgdata15 As String, cfgdata16 As String, cfgdata17 As String, cfgdata18 As String
+        Dim cfgdata20 As String, cfgdata21 As String, cfgdata27 As String, cfgdata25 As String, cfgdata26 As String, cfgdata22 As String, cfgdata23 As String
+        Dim AllData As String, cfgdata28 As String
         Dim iniset1 As String, iniset2 As String, iniset3 As String, iniset4 As String, inisetfinal As String
 
         iniset1 = "\norleto_setting.ini"
@@ -542,11 +541,11 @@ Public Class Form15
 
         FileOpen(1, inisetfinal, OpenMode.Input)
         ipDataList5 = LineInput(1)
-        ' ver keeps characters 1 to 17, the leading part and the capability flags. eva keeps
+        ' head keeps characters 1 to 17, the leading part and the capability flags. tail keeps
         ' characters 32 to 47. With the 14 characters of AllData between them, the rewritten line
         ' keeps the 47-character layout that Form15_Load slices by position.
-        ver = Mid(ipDataList5, 1, 17)
-        eva = Mid(ipDataList5, 32, 16)
+        head = Mid(ipDataList5, 1, 17)
+        tail = Mid(ipDataList5, 32, 16)
         FileClose(1)
 
 
@@ -570,190 +569,190 @@ Public Class Form15
         If Combo1.Visible = True Then
             Select Case Combo1.Text
                 Case "  PCM"
-                    cfgdata3 = "0"
+                    cfgdata15 = "0"
                 Case "  XHQ"
-                    cfgdata3 = "1"
+                    cfgdata15 = "1"
                 Case "  HQ"
-                    cfgdata3 = "2"
+                    cfgdata15 = "2"
                 Case "  SP"
-                    cfgdata3 = "3"
+                    cfgdata15 = "3"
                 Case "  LP"
-                    cfgdata3 = "4"
+                    cfgdata15 = "4"
                 Case Else
-                    cfgdata3 = "9"
+                    cfgdata15 = "9"
             End Select
         Else
-            cfgdata3 = "0"
+            cfgdata15 = "0"
         End If
         If Combo8.Visible = True Then
             Select Case Combo8.Text
                 Case "  VOS Off"
-                    cfgdata9 = "0"
+                    cfgdata22 = "0"
                 Case "  VOS On"
-                    cfgdata9 = "1"
+                    cfgdata22 = "1"
                 Case Else
-                    cfgdata9 = "9"
+                    cfgdata22 = "9"
             End Select
         Else
-            cfgdata9 = "0"
+            cfgdata22 = "0"
         End If
 
         If Combo2.Visible = True Then
             Select Case (Combo2.Text)
                 Case "  +2 (Sensitivity Max)"
-                    krem = "0"
+                    cfgdata16 = "0"
                 Case "  +1 (Sensitivity High)"
-                    krem = "1"
+                    cfgdata16 = "1"
                 Case "   0 (Normal)"
-                    krem = "2"
+                    cfgdata16 = "2"
                 Case "  -1 (Sensitivity Low)"
-                    krem = "3"
+                    cfgdata16 = "3"
                 Case "  -2 (Sensitivity Min)"
-                    krem = "4"
+                    cfgdata16 = "4"
                 Case Else
-                    krem = "9"
+                    cfgdata16 = "9"
             End Select
         Else
-            krem = "0"
+            cfgdata16 = "0"
         End If
 
         If Combo3.Visible = True Then
             Select Case (Combo3.Text)
                 Case "  High"
-                    batout = "0"
+                    cfgdata17 = "0"
                 Case "  Normal"
-                    batout = "1"
+                    cfgdata17 = "1"
                 Case "  Low"
-                    batout = "2"
+                    cfgdata17 = "2"
                 Case Else
-                    batout = "9"
+                    cfgdata17 = "9"
             End Select
         Else
-            batout = "0"
+            cfgdata17 = "0"
         End If
 
         If Combo4.Visible = True Then
             Select Case (Combo4.Text)
                 Case "  On"
-                    vol = "0"
+                    cfgdata18 = "0"
                 Case "  Off"
-                    vol = "1"
+                    cfgdata18 = "1"
                 Case Else
-                    vol = "9"
+                    cfgdata18 = "9"
             End Select
         Else
-            vol = "0"
+            cfgdata18 = "0"
         End If
 
         If Combo7.Visible = True Then
             Select Case (Combo7.Text)
                 Case "  Default"
-                    cfgdata5 = "0"
+                    cfgdata21 = "0"
                 Case "  Rock"
-                    cfgdata5 = "1"
+                    cfgdata21 = "1"
                 Case "  House"
-                    cfgdata5 = "2"
+                    cfgdata21 = "2"
                 Case "  Dance"
-                    cfgdata5 = "3"
+                    cfgdata21 = "3"
                 Case "  Jazz"
-                    cfgdata5 = "4"
+                    cfgdata21 = "4"
                 Case "  Ballad"
-                    cfgdata5 = "5"
+                    cfgdata21 = "5"
                 Case "  R & B"
-                    cfgdata5 = "6"
+                    cfgdata21 = "6"
                 Case "  Classic"
-                    cfgdata5 = "7"
+                    cfgdata21 = "7"
                 Case Else
-                    cfgdata5 = "9"
+                    cfgdata21 = "9"
             End Select
         Else
-            cfgdata5 = "0"
+            cfgdata21 = "0"
         End If
 
         ' Same swapped mapping as Form15_Load: "  1" writes "2" and "  Folder" writes "1".
         If Combo6.Visible = True Then
             Select Case Combo6.Text
                 Case "  Off"
-                    cfgdata4 = "0"
+                    cfgdata20 = "0"
                 Case "  1"
-                    cfgdata4 = "2"
+                    cfgdata20 = "2"
                 Case "  Folder"
-                    cfgdata4 = "1"
+                    cfgdata20 = "1"
                 Case "  All"
-                    cfgdata4 = "3"
+                    cfgdata20 = "3"
                 Case Else
-                    cfgdata4 = "9"
+                    cfgdata20 = "9"
             End Select
         Else
-            cfgdata4 = "0"
+            cfgdata20 = "0"
         End If
 
         If Combo5.Visible = True Then
             Select Case (Combo5.Text)
                 Case "  On"
-                    cfgdata2 = "0"
+                    cfgdata19 = "0"
                 Case "  60 second"
-                    cfgdata2 = "1"
+                    cfgdata19 = "1"
                 Case "  30 second"
-                    cfgdata2 = "2"
+                    cfgdata19 = "2"
                 Case "  10 second"
-                    cfgdata2 = "3"
+                    cfgdata19 = "3"
                 Case "  3 second"
-                    cfgdata2 = "4"
+                    cfgdata19 = "4"
                 Case Else
-                    cfgdata2 = "9"
+                    cfgdata19 = "9"
             End Select
         Else
-            cfgdata2 = "0"
+            cfgdata19 = "0"
         End If
 
         If Combo11.Visible = True Then
             Select Case (Combo11.Text)
                 Case "  60 minute"
-                    cfgdata7 = "0"
+                    cfgdata25 = "0"
                 Case "  30 minute"
-                    cfgdata7 = "1"
+                    cfgdata25 = "1"
                 Case "  10 minute"
-                    cfgdata7 = "2"
+                    cfgdata25 = "2"
                 Case "  3 minute"
-                    cfgdata7 = "3"
+                    cfgdata25 = "3"
                 Case "  1 minute"
-                    cfgdata7 = "4"
+                    cfgdata25 = "4"
                 Case Else
-                    cfgdata7 = "9"
+                    cfgdata25 = "9"
             End Select
         Else
-            cfgdata7 = "0"
+            cfgdata25 = "0"
         End If
 
         If Combo12.Visible = True Then
             Select Case (Combo12.Text)
                 Case "  MIC Internal"
-                    cfgdata8 = "0"
+                    cfgdata26 = "0"
                 Case "  MIC External"
-                    cfgdata8 = "1"
+                    cfgdata26 = "1"
                 Case Else
-                    cfgdata8 = "9"
+                    cfgdata26 = "9"
             End Select
         Else
-            cfgdata8 = "0"
+            cfgdata26 = "0"
         End If
 
         If Combo13.Visible = True Then
             Select Case (Combo13.Text)
                 Case "  LED Off"
-                    cfgdata6 = "0"
+                    cfgdata27 = "0"
                 Case "  LED On"
-                    cfgdata6 = "1"
+                    cfgdata27 = "1"
                 Case Else
-                    cfgdata6 = "9"
+                    cfgdata27 = "9"
             End Select
         Else
-            cfgdata6 = "0"
+            cfgdata27 = "0"
         End If
 
-        cfgdata10 = "0"
-        temp02 = "0"
+        cfgdata23 = "0"
+        cfgdata28 = "0"
 
         ' The 14 characters must stay in this order and length. They go back into positions 18 to
         ' 31 of the settings line, and Form15_Load reads them from there as cfgdata15 to
@@ -762,7 +761,7 @@ Public Class Form15
         ' to 28, MIC to 29 and LED to 30. Positions 26 and 31 are always written as "0". Example:
         ' HQ, Normal, Normal, On, 60 s, Off, Default, VOS Off, English, 60 min, Internal, LED On
         ' gives "22101000010010".
-        AllData = cfgdata3 + krem + batout + vol + cfgdata2 + cfgdata4 + cfgdata5 + cfgdata9 + cfgdata10 + lang + cfgdata7 + cfgdata8 + cfgdata6 + temp02
+        AllData = cfgdata15 + cfgdata16 + cfgdata17 + cfgdata18 + cfgdata19 + cfgdata20 + cfgdata21 + cfgdata22 + cfgdata23 + lang + cfgdata25 + cfgdata26 + cfgdata27 + cfgdata28
         cfgFName = "\date_time.cfg"
         FileNum = FreeFile()
 
@@ -781,7 +780,7 @@ Public Class Form15
             Case iniset1
                 If (Dir(iniset2, vbHidden)) = "" Then
                     FileOpen(1, iniset2, OpenMode.Output)
-                    Print(FileNum, ver + AllData + eva)
+                    Print(FileNum, head + AllData + tail)
 
                     FileClose(1)
                     SetAttr(iniset2, vbHidden)
@@ -790,7 +789,7 @@ Public Class Form15
                     ' output is refused otherwise. The attribute is set again after closing.
                     SetAttr(iniset2, vbNormal)
                     FileOpen(1, iniset2, OpenMode.Output)
-                    Print(FileNum, ver + AllData + eva)
+                    Print(FileNum, head + AllData + tail)
 
                     FileClose(1)
                     SetAttr(iniset2, vbHidden)
@@ -805,7 +804,7 @@ Public Class Form15
             Case iniset2
                 SetAttr(iniset2, vbNormal)
                 FileOpen(1, iniset2, OpenMode.Output)
-                Print(FileNum, ver + AllData + eva)
+                Print(FileNum, head + AllData + tail)
 
                 FileClose(1)
                 SetAttr(iniset2, vbHidden)
@@ -813,14 +812,14 @@ Public Class Form15
             Case iniset3
                 If (Dir(iniset4, vbHidden)) = "" Then
                     FileOpen(1, iniset4, OpenMode.Output)
-                    Print(FileNum, ver + AllData + eva)
+                    Print(FileNum, head + AllData + tail)
 
                     FileClose(1)
                     SetAttr(iniset4, vbHidden)
                 Else
                     SetAttr(iniset4, vbNormal)
                     FileOpen(1, iniset4, OpenMode.Output)
-                    Print(FileNum, ver + AllData + eva)
+                    Print(FileNum, head + AllData + tail)
 
                     FileClose(1)
                     SetAttr(iniset4, vbHidden)
@@ -834,7 +833,7 @@ Public Class Form15
             Case iniset4
                 SetAttr(iniset4, vbNormal)
                 FileOpen(1, iniset4, OpenMode.Output)
-                Print(FileNum, ver + AllData + eva)
+                Print(FileNum, head + AllData + tail)
 
                 FileClose(1)
                 SetAttr(iniset4, vbHidden)
@@ -853,10 +852,10 @@ Public Class Form15
     End Sub
 
     ''' <summary>
-    ''' Despite the name, this runs on every mouse move over the form surface. It refreshes each
-    ''' combo's tooltip to describe the current selection.
+    ''' This runs on every mouse move over the form surface. It refreshes each combo's tooltip to
+    ''' describe the current selection.
     ''' </summary>
-    Private Sub Form15_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub Form15_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
 
         If Combo10.Text = "  Korean" Then
             ToolTip1.SetToolTip(Me.Combo10, "Korean language")
