@@ -11,18 +11,18 @@ Public Class Form16
         ' The clock label refreshes every 100 ms. Timer1 is already enabled by the designer.
         Timer1.Interval = 100
 
-        Dim pathv_soure As String                '파일 경로
+        Dim pathv_source As String                '파일 경로
         Dim pathv_bak1 As String
         Dim pathv_source_old As String
         Dim pathv_bak1_old As String
 
-        Dim set_soure As String
+        Dim set_source As String
         Dim path_source_read As String          '소스 경로명
 
         ' These paths begin with a backslash, so they resolve against the root of the current
         ' drive, not the program folder. The first file found is read, in this order:
         ' norleto_setting.ini, its .bak, system_setting.ini, then its .bak.
-        pathv_soure = "\norleto_setting.ini"
+        pathv_source = "\norleto_setting.ini"
         pathv_bak1 = "\norleto_setting.bak"
         pathv_source_old = "\system_setting.ini"
         pathv_bak1_old = "\system_setting.bak"
@@ -32,7 +32,7 @@ Public Class Form16
         path_source_read = ""
 
         '파일 확인
-        If Dir(pathv_soure, FileAttribute.Hidden) = "" Then
+        If Dir(pathv_source, FileAttribute.Hidden) = "" Then
             If Dir(pathv_bak1, FileAttribute.Hidden) = "" Then
                 If Dir(pathv_source_old, FileAttribute.Hidden) = "" Then
                     If Dir(pathv_bak1_old, FileAttribute.Hidden) = "" Then
@@ -46,12 +46,12 @@ Public Class Form16
                 path_source_read = pathv_bak1
             End If
         Else
-            path_source_read = pathv_soure
+            path_source_read = pathv_source
         End If
 
         ' Only the first line of the file is used.
         FileOpen(1, path_source_read, OpenMode.Input)
-        set_soure = LineInput(1)
+        set_source = LineInput(1)
 
         ' Layout of that line, counted from 1. Chars 3-16 are fourteen "use" flags saying whether
         ' and how the model offers each option, and char 17 is skipped. Chars 18-31 hold the
@@ -69,35 +69,35 @@ Public Class Form16
 
         ' TextBox1 only displays the version. Button1_Click copies chars 32-47 straight from the
         ' file, so editing the box changes nothing that gets written.
-        set_version_read = Mid(set_soure, 33, 15)
-        use_mode_read = Mid(set_soure, 3, 1)           '파일로딩
-        use_vos_level_read = Mid(set_soure, 4, 1)
-        use_mic_sense_read = Mid(set_soure, 5, 1)
-        use_low_cut_read = Mid(set_soure, 6, 1)
-        use_screen_off_read = Mid(set_soure, 7, 1)
-        use_repeat_read = Mid(set_soure, 8, 1)
-        use_equalizer_read = Mid(set_soure, 9, 1)
-        use_vos_read = Mid(set_soure, 10, 1)
-        use_not_use_01_read = Mid(set_soure, 11, 1)
-        use_language_read = Mid(set_soure, 12, 1)
-        use_auto_off_time_read = Mid(set_soure, 13, 1)
-        use_mic_ext_read = Mid(set_soure, 14, 1)
-        use_led_on_read = Mid(set_soure, 15, 1)
-        use_not_use_02_read = Mid(set_soure, 16, 1)
-        set_mode_read = Mid(set_soure, 18, 1)
-        set_vos_level_read = Mid(set_soure, 19, 1)
-        set_mic_sense_read = Mid(set_soure, 20, 1)
-        set_low_cut_read = Mid(set_soure, 21, 1)
-        set_screen_off_read = Mid(set_soure, 22, 1)
-        set_repeat_read = Mid(set_soure, 23, 1)
-        set_equalizer_read = Mid(set_soure, 24, 1)
-        set_vos_read = Mid(set_soure, 25, 1)
-        set_not_use_01_read = Mid(set_soure, 26, 1)
-        set_language_read = Mid(set_soure, 27, 1)
-        set_auto_off_time_read = Mid(set_soure, 28, 1)
-        set_mic_ext_read = Mid(set_soure, 29, 1)
-        set_led_on_read = Mid(set_soure, 30, 1)
-        set_not_use_02_read = Mid(set_soure, 31, 1)
+        set_version_read = Mid(set_source, 33, 15)
+        use_mode_read = Mid(set_source, 3, 1)           '파일로딩
+        use_vos_level_read = Mid(set_source, 4, 1)
+        use_mic_sense_read = Mid(set_source, 5, 1)
+        use_low_cut_read = Mid(set_source, 6, 1)
+        use_screen_off_read = Mid(set_source, 7, 1)
+        use_repeat_read = Mid(set_source, 8, 1)
+        use_equalizer_read = Mid(set_source, 9, 1)
+        use_vos_read = Mid(set_source, 10, 1)
+        use_not_use_01_read = Mid(set_source, 11, 1)
+        use_language_read = Mid(set_source, 12, 1)
+        use_auto_off_time_read = Mid(set_source, 13, 1)
+        use_mic_ext_read = Mid(set_source, 14, 1)
+        use_led_on_read = Mid(set_source, 15, 1)
+        use_not_use_02_read = Mid(set_source, 16, 1)
+        set_mode_read = Mid(set_source, 18, 1)
+        set_vos_level_read = Mid(set_source, 19, 1)
+        set_mic_sense_read = Mid(set_source, 20, 1)
+        set_low_cut_read = Mid(set_source, 21, 1)
+        set_screen_off_read = Mid(set_source, 22, 1)
+        set_repeat_read = Mid(set_source, 23, 1)
+        set_equalizer_read = Mid(set_source, 24, 1)
+        set_vos_read = Mid(set_source, 25, 1)
+        set_not_use_01_read = Mid(set_source, 26, 1)
+        set_language_read = Mid(set_source, 27, 1)
+        set_auto_off_time_read = Mid(set_source, 28, 1)
+        set_mic_ext_read = Mid(set_source, 29, 1)
+        set_led_on_read = Mid(set_source, 30, 1)
+        set_not_use_02_read = Mid(set_source, 31, 1)
         FileClose(1)
 
         TextBox1.Text = set_version_read
@@ -520,44 +520,44 @@ Public Class Form16
     ''' boxes, writes date_time.cfg and the backup, then ends the program.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim pathv_sound As String                '파일 경로
+        Dim pathv_source As String                '파일 경로
         Dim pathv_bak1 As String
-        Dim pathv_sound_old As String
+        Dim pathv_source_old As String
         Dim pathv_bak1_old As String
 
-        Dim set_sound As String
-        Dim path_sound As String
-        Dim path_sound_read As String          '소스 경로명
+        Dim set_source As String
+        Dim path_date_time As String
+        Dim path_source_read As String          '소스 경로명
 
-        pathv_sound = "\norleto_setting.ini"
+        pathv_source = "\norleto_setting.ini"
         pathv_bak1 = "\norleto_setting.bak"
-        pathv_sound_old = "\system_setting.ini"
+        pathv_source_old = "\system_setting.ini"
         pathv_bak1_old = "\system_setting.bak"
 
-        path_sound_read = ""
+        path_source_read = ""
 
         '파일 확인
-        If Dir(pathv_sound, FileAttribute.Hidden) = "" Then
+        If Dir(pathv_source, FileAttribute.Hidden) = "" Then
             If Dir(pathv_bak1, FileAttribute.Hidden) = "" Then
-                If Dir(pathv_sound_old, FileAttribute.Hidden) = "" Then
+                If Dir(pathv_source_old, FileAttribute.Hidden) = "" Then
                     If Dir(pathv_bak1_old, FileAttribute.Hidden) = "" Then
                     Else
-                        path_sound_read = pathv_bak1_old
+                        path_source_read = pathv_bak1_old
                     End If
                 Else
-                    path_sound_read = pathv_sound_old
+                    path_source_read = pathv_source_old
                 End If
             Else
-                path_sound_read = pathv_bak1
+                path_source_read = pathv_bak1
             End If
         Else
-            path_sound_read = pathv_sound
+            path_source_read = pathv_source
         End If
 
         ' Only the header (chars 1-17) and the version block (chars 32-47) are kept from the file.
         ' Chars 18-31 are rebuilt below.
-        FileOpen(1, path_sound_read, OpenMode.Input)
-        set_sound = LineInput(1)
+        FileOpen(1, path_source_read, OpenMode.Input)
+        set_source = LineInput(1)
 
         Dim set_mode_read As String, set_vos_level_read As String, set_mic_sense_read As String, set_low_cut_read As String
         Dim set_screen_off_read As String, set_repeat_read As String, set_equalizer_read As String, set_vos_read As String
@@ -567,21 +567,21 @@ Public Class Form16
         Dim set_head_read As String
         Dim set_version_read As String
 
-        set_head_read = Mid(set_sound, 1, 17)
-        set_version_read = Mid(set_sound, 32, 16)
+        set_head_read = Mid(set_source, 1, 17)
+        set_version_read = Mid(set_source, 32, 16)
         FileClose(1)
 
         ' Each box maps back by exact item text. A hidden box writes "0", and text that matches no
         ' item writes "9".
         If Combo10.Visible Then
             If Combo10.Text = "  Korean" Then
-                set_language_read = 0
+                set_language_read = "0"
             ElseIf Combo10.Text = "  English" Then
-                set_language_read = 1
+                set_language_read = "1"
             ElseIf Combo10.Text = "  Japanese" Then
-                set_language_read = 2
+                set_language_read = "2"
             Else
-                set_language_read = 9
+                set_language_read = "9"
             End If
         Else
             set_language_read = "0"
@@ -589,17 +589,17 @@ Public Class Form16
 
         If Combo1.Visible Then
             If Combo1.Text = "  PCM" Then
-                set_mode_read = 0
+                set_mode_read = "0"
             ElseIf Combo1.Text = "  XHQ" Then
-                set_mode_read = 1
+                set_mode_read = "1"
             ElseIf Combo1.Text = "  HQ" Then
-                set_mode_read = 2
+                set_mode_read = "2"
             ElseIf Combo1.Text = "  SP" Then
-                set_mode_read = 3
+                set_mode_read = "3"
             ElseIf Combo1.Text = "  LP" Then
-                set_mode_read = 4
+                set_mode_read = "4"
             Else
-                set_mode_read = 9
+                set_mode_read = "9"
             End If
         Else
             set_mode_read = "0"
@@ -773,23 +773,21 @@ Public Class Form16
             & set_led_on_read & set_not_use_02_read
 
         ' The config file sits at the drive root too and is overwritten on every run.
-        path_sound = "\date_time.cfg"
+        path_date_time = "\date_time.cfg"
         Dim n As Integer
         ' No file is open at this point, so FreeFile returns 1. Print(n, ...) below therefore
         ' writes to the file opened as number 1.
         n = FreeFile()
 
-        FileOpen(1, path_sound, OpenMode.Output)
-        Dim date_d As String
+        FileOpen(1, path_date_time, OpenMode.Output)
         ' The line is a 19-character timestamp, then "E", then the 14 value digits: 34 characters
         ' in all. Print adds no line break.
-        date_d = (Format(Now, "yyyy MM dd HH mm ss")) & "E" & set_values
-        Print(n, (date_d))
+        Print(n, Format(Now, "yyyy MM dd HH mm ss") & "E" & set_values)
         FileClose(1)
 
         ' How the backup is refreshed depends on which file was read.
-        Select Case path_sound_read
-            Case pathv_sound
+        Select Case path_source_read
+            Case pathv_source
                 If Dir(pathv_bak1, FileAttribute.Hidden) = "" Then
                     FileOpen(1, pathv_bak1, OpenMode.Output)
                     ' The backup line is 17 + 14 + 16 = 47 characters, so every field stays at the
@@ -808,9 +806,9 @@ Public Class Form16
                 End If
                 ' Once the backup holds the new values, the .ini is deleted. The next run then
                 ' finds the .bak first.
-                If Dir(pathv_sound, FileAttribute.Hidden) <> "" Then
-                    SetAttr(pathv_sound, FileAttribute.Normal)
-                    Kill(pathv_sound)
+                If Dir(pathv_source, FileAttribute.Hidden) <> "" Then
+                    SetAttr(pathv_source, FileAttribute.Normal)
+                    Kill(pathv_source)
                 Else
 
                 End If
@@ -823,7 +821,7 @@ Public Class Form16
 
                 SetAttr(pathv_bak1, FileAttribute.Hidden)
             ' Same as the first branch, using the older file names.
-            Case pathv_sound_old
+            Case pathv_source_old
                 If Dir(pathv_bak1_old, FileAttribute.Hidden) = "" Then
                     FileOpen(1, pathv_bak1_old, OpenMode.Output)
                     Print(n, (set_head_read & set_values & set_version_read))
@@ -836,9 +834,9 @@ Public Class Form16
                     FileClose(1)
                     SetAttr(pathv_bak1_old, FileAttribute.Hidden)
                 End If
-                If Dir(pathv_sound_old, FileAttribute.Hidden) <> "" Then
-                    SetAttr(pathv_sound_old, FileAttribute.Normal)
-                    Kill(pathv_sound_old)
+                If Dir(pathv_source_old, FileAttribute.Hidden) <> "" Then
+                    SetAttr(pathv_source_old, FileAttribute.Normal)
+                    Kill(pathv_source_old)
                 Else
 
                 End If
@@ -867,7 +865,7 @@ Public Class Form16
     ''' Handles MouseMove, so each combo's tooltip is refreshed to describe its current selection
     ''' whenever the pointer moves over the form.
     ''' </summary>
-    Private Sub Form16_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub Form16_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If Combo10.Text = "  Korean" Then
             ToolTip1.SetToolTip(Me.Combo10, "Korean language")
         ElseIf Combo10.Text = "  English" Then
