@@ -201,7 +201,7 @@ Public Class Form17
         Dim time_eq_end_36 As String = Mid(total_st_text, 49, 2)
 
         FileClose(1)
-        '-----------------------------Norleto_setting.ini√-------------------------------------
+        '-----------------------------Norleto_setting.ini-------------------------------------
         TextBox1.Text = project_name    'Project Name
 
         '------------------------------------------------------------------------------------
@@ -215,19 +215,19 @@ Public Class Form17
 
         End Select
         '-----------------------------------------SCHEDULE RECORDING-----------------------------------------------
-        For names As Integer = 0 To 23
+        For hour As Integer = 0 To 23
             ' Hours are built as "00" to "23" so they compare equal to the stored two characters.
             ' A stored hour with no match leaves Combo1 without a selection.
-            If names < 10 Then
-                DATETIME_a_str = "0" & names
+            If hour < 10 Then
+                DATETIME_a_str = "0" & hour
             Else
-                DATETIME_a_str = names
+                DATETIME_a_str = hour
             End If
 
-            Combo1.Items.Insert(names, DATETIME_a_str)
+            Combo1.Items.Insert(hour, DATETIME_a_str)
 
             If DATETIME_a_str = time_eq_32 Then
-                Combo1.Text = Combo1.Items(names)
+                Combo1.Text = Combo1.Items(hour)
             End If
         Next
 
@@ -747,170 +747,170 @@ Public Class Form17
 
         Dim total_st_save_name As String = ""
         '-------------------------------------------------------------------------------------------
-        Dim time_eq_2 As String = "0"
-        Dim time_eq_3 As String = "0"
-        Dim time_eq_4 As String
-        Dim time_eq_5 As String
-        Dim time_eq_6 As String
-        Dim time_eq_7 As String
-        Dim time_eq_9 As String
-        Dim time_eq_10 As String
-        Dim time_eq_11 As String
-        Dim time_eq_12 As String
-        Dim time_eq_13 As String
-        Dim time_eq_14 As String
+        Dim time_eq_18 As String = "0"
+        Dim time_eq_17 As String = "0"
+        Dim time_eq_19 As String
+        Dim time_eq_21 As String
+        Dim time_eq_20 As String
         Dim time_eq_22 As String
+        Dim time_eq_23 As String
+        Dim time_eq_25 As String
+        Dim time_eq_26 As String
+        Dim time_eq_27 As String
+        Dim time_eq_28 As String
+        Dim time_eq_29 As String
+        Dim time_eq_24 As String
         '-------------------------------------------------------------------------------------------
         If Frame1.Visible = True Then
             If Option1.Checked = True Then
-                time_eq_3 = "0"
+                time_eq_17 = "0"
             ElseIf Option2.Checked = True Then
-                time_eq_3 = "1"
+                time_eq_17 = "1"
             ElseIf Option3.Checked = True Then
-                time_eq_3 = "2"
+                time_eq_17 = "2"
             ElseIf Option4.Checked = True Then
-                time_eq_3 = "3"
+                time_eq_17 = "3"
             ElseIf Option5.Checked = True Then
-                time_eq_3 = "4"
+                time_eq_17 = "4"
             Else
-                time_eq_3 = "9"
+                time_eq_17 = "9"
             End If
         Else    ' Disable
-            time_eq_3 = "0"
+            time_eq_17 = "0"
         End If
 
         If Frame8.Visible = True Then
             If Option34.Checked = True Then
-                time_eq_22 = "0"
+                time_eq_24 = "0"
             ElseIf Option35.Checked = True Then
-                time_eq_22 = "1"
+                time_eq_24 = "1"
             Else
-                time_eq_22 = "9"
+                time_eq_24 = "9"
             End If
         Else    ' Disable
-            time_eq_22 = "0"
+            time_eq_24 = "0"
         End If
 
         If Frame2.Visible = True Then
             If Option7.Checked = True Then
-                time_eq_2 = "0"
+                time_eq_18 = "0"
             ElseIf Option8.Checked = True Then
-                time_eq_2 = "1"
+                time_eq_18 = "1"
             ElseIf Option9.Checked = True Then
-                time_eq_2 = "2"
+                time_eq_18 = "2"
             ElseIf Option10.Checked = True Then
-                time_eq_2 = "3"
+                time_eq_18 = "3"
             ElseIf Option11.Checked = True Then
-                time_eq_2 = "4"
+                time_eq_18 = "4"
             Else
-                time_eq_2 = "9"
+                time_eq_18 = "9"
             End If
         Else
-            time_eq_2 = "0"
+            time_eq_18 = "0"
         End If
 
         ' Indicator On is stored as 0 and Off as 5, which Form17_Load reads back as On and Off.
         If frame14.Visible = True Then
             If Option18.Checked = True Then
-                time_eq_5 = "0"
+                time_eq_21 = "0"
             ElseIf Option19.Checked = True Then
-                time_eq_5 = "5"
+                time_eq_21 = "5"
             Else
-                time_eq_5 = "9"
+                time_eq_21 = "9"
             End If
         Else    ' Disable
-            time_eq_5 = "0"
+            time_eq_21 = "0"
         End If
 
         ' Schedule digit = 2 × (index of the duration in Combo3), plus 1 when On. For example "05"
         ' is index 2, giving "4" when Off and "5" when On.
-        Dim time_eq_23 As String = "0"
+        Dim time_eq_30 As String = "0"
         If Frame11.Visible = True Then
             If Option41.Checked = True Then
                 Select Case Combo3.Text()
                     Case "01"       '01
-                        time_eq_23 = "0"
+                        time_eq_30 = "0"
                     Case "02"       '02
-                        time_eq_23 = "2"
+                        time_eq_30 = "2"
                     Case "05"       '05
-                        time_eq_23 = "4"
+                        time_eq_30 = "4"
                     Case "10"       '10
-                        time_eq_23 = "6"
+                        time_eq_30 = "6"
                     Case "20"       '20
-                        time_eq_23 = "8"
+                        time_eq_30 = "8"
                 End Select
             ElseIf Option42.Checked = True Then
                 Select Case Combo3.Text()
                     Case "01"       '01
-                        time_eq_23 = "1"
+                        time_eq_30 = "1"
                     Case "02"       '02
-                        time_eq_23 = "3"
+                        time_eq_30 = "3"
                     Case "05"       '05
-                        time_eq_23 = "5"
+                        time_eq_30 = "5"
                     Case "10"       '10
-                        time_eq_23 = "7"
+                        time_eq_30 = "7"
                     Case "20"       '20
-                        time_eq_23 = "9"
+                        time_eq_30 = "9"
                 End Select
             Else
-                time_eq_23 = "0"
+                time_eq_30 = "0"
             End If
         Else    ' Disable
-            time_eq_23 = "0"
+            time_eq_30 = "0"
         End If
 
 
         If Frame13.Visible = True Then
             If Option15.Checked = True Then
-                time_eq_4 = "0"
+                time_eq_19 = "0"
             ElseIf Option16.Checked = True Then
-                time_eq_4 = "1"
+                time_eq_19 = "1"
             ElseIf Option17.Checked = True Then
-                time_eq_4 = "2"
+                time_eq_19 = "2"
             Else
-                time_eq_4 = "0"
+                time_eq_19 = "0"
             End If
         Else    ' Disable
-            time_eq_4 = "0"
+            time_eq_19 = "0"
         End If
 
-        Dim time_eq_16 As String = "0"
+        Dim time_eq_31 As String = "0"
         ' This reverses the theme mapping in Form17_Load: A/B/C give 0/1/2 with 24h and 3/4/5 with
         ' 12h.
         If Frame12.Visible = True Then
             If Option12.Checked = True Then
                 If Option21.Checked = True Then
-                    time_eq_16 = "3"
+                    time_eq_31 = "3"
                 ElseIf Option22.Checked = True Then
-                    time_eq_16 = "0"
+                    time_eq_31 = "0"
                 End If
             ElseIf Option13.Checked = True Then
                 If Option21.Checked = True Then
-                    time_eq_16 = "4"
+                    time_eq_31 = "4"
                 ElseIf Option22.Checked = True Then
-                    time_eq_16 = "1"
+                    time_eq_31 = "1"
                 End If
             ElseIf Option14.Checked = True Then
                 If Option21.Checked = True Then
-                    time_eq_16 = "5"
+                    time_eq_31 = "5"
                 ElseIf Option22.Checked = True Then
-                    time_eq_16 = "2"
+                    time_eq_31 = "2"
                 End If
             Else
-                time_eq_16 = "0"
+                time_eq_31 = "0"
             End If
         ElseIf Frame21.Visible = True Then
             If Option31.Checked = True Then
-                time_eq_16 = "7"
+                time_eq_31 = "7"
             ElseIf Option32.Checked = True Then
-                time_eq_16 = "6"
+                time_eq_31 = "6"
             Else
-                time_eq_16 = "6"
+                time_eq_31 = "6"
             End If
         Else
-            time_eq_16 = "0"
+            time_eq_31 = "0"
         End If
-        Dim time_eq_28 As String = "00"
+        Dim time_eq_32 As String = "00"
 
         Dim combo1_compare As String
         Dim compare_minute As String
@@ -925,7 +925,7 @@ Public Class Form17
             End If
 
             If Combo1.Text() = combo1_compare Then
-                time_eq_28 = combo1_compare
+                time_eq_32 = combo1_compare
             End If
 
         Next
@@ -947,24 +947,24 @@ Public Class Form17
         Next
         '-----------------------------------------------------------------------
 
-        time_eq_6 = "0"
-        ' These and time_eq_6 above are fixed to 0; they fill positions 21, 23, 24 and 26 to 30.
-        time_eq_7 = "0"
-        time_eq_9 = "0"
-        time_eq_10 = "0"
-        time_eq_11 = "0"
-        time_eq_12 = "0"
-        time_eq_13 = "0"
-        time_eq_14 = "0"
+        time_eq_20 = "0"
+        ' These and time_eq_20 above are fixed to 0; they fill positions 21, 23, 24 and 26 to 30.
+        time_eq_22 = "0"
+        time_eq_23 = "0"
+        time_eq_25 = "0"
+        time_eq_26 = "0"
+        time_eq_27 = "0"
+        time_eq_28 = "0"
+        time_eq_29 = "0"
 
         ' The 15 digits fill positions 18 to 32 of the settings line, in the order Form17_Load
         ' reads them back as time_eq_17 to time_eq_31: quality, VOS level, mic sense, a fixed 0,
         ' indicator, two fixed 0s, VOS on/off, five fixed 0s, schedule, theme. Reordering this
         ' concatenation breaks the round trip between saving and loading.
-        total_st_save_name = time_eq_3 + time_eq_2 + time_eq_4 + time_eq_6 + time_eq_5 + time_eq_7 + time_eq_9 + time_eq_22 + time_eq_10 + time_eq_11 + time_eq_12 + time_eq_13 + time_eq_14 + time_eq_23 + time_eq_16
+        total_st_save_name = time_eq_17 + time_eq_18 + time_eq_19 + time_eq_20 + time_eq_21 + time_eq_22 + time_eq_23 + time_eq_24 + time_eq_25 + time_eq_26 + time_eq_27 + time_eq_28 + time_eq_29 + time_eq_30 + time_eq_31
         ' The schedule start is HHMM plus six zeros, e.g. hour "07" and minute "30" give
         ' "0730000000", 10 characters for positions 41 to 50.
-        time_str = time_eq_28 + compare_minute + "000000"
+        time_str = time_eq_32 + compare_minute + "000000"
 
         Dim total_st_filename As String = "\date_time.cfg"
 
