@@ -147,7 +147,7 @@ Public Class Form18
         Dim txt_KeyEnable As String = Mid(a, 8, 1)
 
         Dim txt_REF1 As String = Mid(a, 9, 1)
-        Dim txt_VOS_Enalble As String = Mid(a, 10, 1)
+        Dim txt_VOS_Enable As String = Mid(a, 10, 1)
 
         Dim txt_REF2 As String = Mid(a, 11, 1)
         Dim txt_REF3 As String = Mid(a, 12, 1)
@@ -207,16 +207,16 @@ Public Class Form18
         TextBox1.Text = txt_Vol
 
 
-        Dim min As Integer
-        For min = 0 To 23
+        Dim hour As Integer
+        For hour = 0 To 23
             ' Pads to two digits so the text matches the file's hour field. For example, 7 gives
             ' "07". Combo1 stays blank if no hour matches.
-            If min < 10 Then List_help = "0" & min Else List_help = min
-            Combo1.Items.Insert(min, List_help)
+            If hour < 10 Then List_help = "0" & hour Else List_help = hour
+            Combo1.Items.Insert(hour, List_help)
 
-            If List_help = txt_Schedule Then Combo1.Text = Combo1.Items(min)
+            If List_help = txt_Schedule Then Combo1.Text = Combo1.Items(hour)
 
-        Next min
+        Next hour
         Combo2.Items.Insert(0, "00")
         Combo2.Items.Insert(1, "05")
         Combo2.Items.Insert(2, "10")
@@ -335,7 +335,7 @@ Public Class Form18
                 End
         End Select
 
-        Select Case txt_VOS_Enalble
+        Select Case txt_VOS_Enable
             Case 0
                 Frame8.Visible = False
             Case 1
@@ -635,7 +635,7 @@ Public Class Form18
         ' five pass-through characters from 51 on are carried into the new line.
         FileOpen(1, file_name, OpenMode.Input)
         Dim a As String = LineInput(1)
-        Dim Passcode As String = Mid(a, 1, 17)
+        Dim txt_Head As String = Mid(a, 1, 17)
         Dim txt_Vol As String = Mid(a, 33, 8)
 
         Dim txt_Encryption2 As String = Mid(a, 51, 1)
@@ -845,7 +845,7 @@ Public Class Form18
         time_data2 = D & E_Min + "000000"
         norleto_data = txt_Encryption2 & g & txt_Encryption3 & Search2 & h & txt_Encryption4 & Search3 & w & txt_Encryption5 & Search4 & Search1 & txt_Encryption6 & C
         '' 계산해서 내부값 만듦
-        norleto_data_binary = Passcode & date_time_data & txt_Vol & time_data2 & norleto_data ' 설정을 한줄로 만듦
+        norleto_data_binary = txt_Head & date_time_data & txt_Vol & time_data2 & norleto_data ' 설정을 한줄로 만듦
 
         recordFile = "\date_time.cfg"
         recordFileNum = FreeFile()        ' 파일 번호 할당
