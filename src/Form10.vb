@@ -3,7 +3,7 @@ Public Class Form10
         Dim norleto_setting_ini, norleto_setting_bak, SystemFile_IO, system_setting_ini, system_setting_bak, FL As String
         Dim VERSION As String
         Dim MODE, REC, VOX_ON_OFF, VOX1, VOX2, VOX3, VOX4, VOX5, VOX6 As String
-        Dim VOX7, VOX_THRESHOLD, BIAS, PLAY_VOL, REC_VOX_METHOD, VOX_METHOD_USE, REC_LED As String
+        Dim VOX7, VOX_THRESHOLD, BIAS, PLAY_VOL, REC_VOX_METHOD, REC_QUALITY, REC_LED As String
         Dim VOX_POINTER, BASE_LINE, TOUCH_NOISE_LEVEL, OPEN_DC_BUZZER, RESERVE_7 As String
 
         Form1.Close()
@@ -79,9 +79,8 @@ Public Class Form10
         BIAS = Mid(SystemFile_IO, 14, 1)
         PLAY_VOL = Mid(SystemFile_IO, 15, 1)
         REC_VOX_METHOD = Mid(SystemFile_IO, 16, 1)
-        ' Column 18 holds the quality index that Button1 writes as REC_QUALITY, whatever the
-        ' variable name says.
-        VOX_METHOD_USE = Mid(SystemFile_IO, 18, 1)
+        ' Column 18 holds the quality index that Button1 writes as REC_QUALITY.
+        REC_QUALITY = Mid(SystemFile_IO, 18, 1)
         ' These reads overwrite VOX1–VOX7 taken from columns 6–12, so the SVOS selection below
         ' uses column 19, the column Button1 writes the sensitivity to.
         VOX1 = Mid(SystemFile_IO, 19, 1)
@@ -173,7 +172,7 @@ Public Class Form10
         End Select
 
         'REC_QUALITY 확인
-        Select Case VOX_METHOD_USE
+        Select Case REC_QUALITY
             Case 0
                 Option1.Checked = True
             Case 1
@@ -221,7 +220,7 @@ Public Class Form10
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim SystemFile_IO, SystemFile_Name, SystemFile_Name_bak, SystemFile_Name_PRJ, SystemFile_Name_bak_PRJ, FL, DateTimeFile_Name As String
-        Dim REC_QUALITY, DEFAULT_REC, VOX_ON_FF, HIGHT_PASS_FILTER, NOISE_GAIT, AGC, BIAS, REC_DIGITAL_GAIN, TOUCH_CONTROL, TOUCH_SENSITIVITY, TOUCH_NOISE_LEVEL, OPEN_DC_BUZZER, LED_CONTROL, RESERVE As String
+        Dim REC_QUALITY, DEFAULT_REC, VOX_ON_OFF, HIGH_PASS_FILTER, NOISE_GATE, AGC, BIAS, REC_DIGITAL_GAIN, TOUCH_CONTROL, TOUCH_SENSITIVITY, TOUCH_NOISE_LEVEL, OPEN_DC_BUZZER, LED_CONTROL, RESERVE As String
         Dim SETTING_HEAD, RESERVE_str, RESERVE_str_bak As String, FileNo As Integer
 
         'File감지
@@ -331,9 +330,9 @@ Public Class Form10
         End If
 
         'Insert model variables
-        VOX_ON_FF = "0"
-        HIGHT_PASS_FILTER = "0"
-        NOISE_GAIT = "0"
+        VOX_ON_OFF = "0"
+        HIGH_PASS_FILTER = "0"
+        NOISE_GATE = "0"
         AGC = "0"
         BIAS = "0"
         REC_DIGITAL_GAIN = "0"
@@ -346,7 +345,7 @@ Public Class Form10
         ' RESERVE_str is 14 single characters, so the rewritten line is 17 head + 14 + 16 tail =
         ' 47 characters. Its characters land at columns 18–31, so quality goes back to column 18,
         ' sensitivity to 19 and LED to 30, the same columns Form10_Load reads.
-        RESERVE_str = REC_QUALITY + DEFAULT_REC + VOX_ON_FF + HIGHT_PASS_FILTER + NOISE_GAIT + AGC + BIAS + REC_DIGITAL_GAIN + TOUCH_CONTROL + TOUCH_SENSITIVITY + TOUCH_NOISE_LEVEL + OPEN_DC_BUZZER + LED_CONTROL + RESERVE
+        RESERVE_str = REC_QUALITY + DEFAULT_REC + VOX_ON_OFF + HIGH_PASS_FILTER + NOISE_GATE + AGC + BIAS + REC_DIGITAL_GAIN + TOUCH_CONTROL + TOUCH_SENSITIVITY + TOUCH_NOISE_LEVEL + OPEN_DC_BUZZER + LED_CONTROL + RESERVE
 
         'Create date_time.cfg file
         DateTimeFile_Name = "\date_time.cfg"
