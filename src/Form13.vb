@@ -61,7 +61,7 @@ Public Class Form13
 
 
         ' Mid is 1-based. Mid(Data, 33, 15) takes characters 33 to 47.
-        Dim DATE_Time As String = Mid(Data, 33, 15)
+        Dim VersionText As String = Mid(Data, 33, 15)
         Dim RECORD_MODE As String = Mid(Data, 3, 1)
         Dim RECORD_SubMode As String = Mid(Data, 4, 1)
         Dim RECORD_LIMIT As String = Mid(Data, 5, 1)
@@ -69,7 +69,7 @@ Public Class Form13
         Dim NO_LIMIT As String = Mid(Data, 7, 1)
         Dim AUTO_GAIN As String = Mid(Data, 8, 1)
         Dim TEST As String = Mid(Data, 9, 1)
-        Dim BTTERY_TYPE As String = Mid(Data, 10, 1)
+        Dim BATTERY_TYPE As String = Mid(Data, 10, 1)
         Dim LOW_CUT1 As String = Mid(Data, 11, 1)
         Dim LOW_CUT2 As String = Mid(Data, 12, 1)
         Dim LOW_Filter As String = Mid(Data, 13, 1)
@@ -94,7 +94,7 @@ Public Class Form13
 
         FileClose(1)
 
-        TextBox1.Text = DATE_Time
+        TextBox1.Text = VersionText
 
         ' RECORD_MODE only hides or disables quality choices. Codes 8 and 9 disable rather than
         ' hide, so those buttons still show.
@@ -257,7 +257,7 @@ Public Class Form13
 
         ' The first 17 and last 16 characters of the source line are kept unchanged for the
         ' backup.
-        Dim DateAndTime As String = Mid(Data, 1, 17)
+        Dim SettingHead As String = Mid(Data, 1, 17)
         Dim CurrentSetting As String = Mid(Data, 32, 16)
 
         FileClose(1)
@@ -357,7 +357,7 @@ Public Class Form13
                     ' The backup line is 17 + 14 + 16 = 47 characters. Characters 1 to 17 and 32
                     ' to 47 are kept from the source line, and characters 18 to 31 get the new
                     ' settings.
-                    Print(Fnum, DateAndTime & AllData & CurrentSetting)
+                    Print(Fnum, SettingHead & AllData & CurrentSetting)
                     FileClose(1)
 
                     SetAttr(pathname2, FileAttribute.Hidden)
@@ -368,7 +368,7 @@ Public Class Form13
 
                     FileOpen(1, pathname2, OpenMode.Output)
 
-                    Print(Fnum, DateAndTime & AllData & CurrentSetting)
+                    Print(Fnum, SettingHead & AllData & CurrentSetting)
                     FileClose(1)
 
                     SetAttr(pathname2, FileAttribute.Hidden)
@@ -393,7 +393,7 @@ Public Class Form13
 
                 FileOpen(1, pathname2, OpenMode.Output)
 
-                Print(Fnum, DateAndTime & AllData & CurrentSetting)
+                Print(Fnum, SettingHead & AllData & CurrentSetting)
                 FileClose(1)
 
                 SetAttr(pathname2, FileAttribute.Hidden)
@@ -405,7 +405,7 @@ Public Class Form13
 
                     FileOpen(1, pathname4, OpenMode.Output)
 
-                    Print(Fnum, DateAndTime & AllData & CurrentSetting)
+                    Print(Fnum, SettingHead & AllData & CurrentSetting)
                     FileClose(1)
 
                     SetAttr(pathname4, FileAttribute.Hidden)
@@ -416,7 +416,7 @@ Public Class Form13
 
                     FileOpen(1, pathname4, OpenMode.Output)
 
-                    Print(Fnum, DateAndTime & AllData & CurrentSetting)
+                    Print(Fnum, SettingHead & AllData & CurrentSetting)
                     FileClose(1)
 
                     SetAttr(pathname4, FileAttribute.Hidden)
@@ -439,7 +439,7 @@ Public Class Form13
 
                 FileOpen(1, pathname4, OpenMode.Output)
 
-                Print(Fnum, DateAndTime & AllData & CurrentSetting)
+                Print(Fnum, SettingHead & AllData & CurrentSetting)
                 FileClose(1)
 
                 SetAttr(pathname4, FileAttribute.Hidden)
