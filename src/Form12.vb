@@ -9,8 +9,8 @@ Public Class Form12
         Dim Inif As String
         Dim recmode As String
         Dim recquality As String
-        Dim re As String
         Dim recled As String
+        Dim use_recled As String
         Dim Sleeptime As String
         Dim Sleepwave As String
 
@@ -71,7 +71,7 @@ Public Class Form12
         Dim String_1D As String = Mid(Inif, 12, 1)
         Dim String_2D As String = Mid(Inif, 13, 1)
         Dim String_3D As String = Mid(Inif, 14, 1)
-        recled = Mid(Inif, 15, 1)
+        use_recled = Mid(Inif, 15, 1)
         Dim sleepmode As String = Mid(Inif, 16, 1)
         recquality = Mid(Inif, 18, 1)
         Dim rec_on_dis As String = Mid(Inif, 19, 1)
@@ -85,7 +85,7 @@ Public Class Form12
         Dim clip As String = Mid(Inif, 27, 1)
         Dim longrec As String = Mid(Inif, 28, 1)
         Dim pin_lang As String = Mid(Inif, 29, 1)
-        re = Mid(Inif, 30, 1)
+        recled = Mid(Inif, 30, 1)
         Dim recdog As String = Mid(Inif, 31, 1)
 
         FileClose(1)
@@ -129,7 +129,7 @@ Public Class Form12
                 End
         End Select
 
-        Select Case recled
+        Select Case use_recled
             Case 0
                 Option41.Enabled = False
                 Option42.Enabled = False
@@ -160,8 +160,9 @@ Public Class Form12
                 End
         End Select
 
-        ' re holds the current LED choice and recled only says whether the choice is offered.
-        Select Case re
+        ' recled holds the current LED choice and use_recled only says whether the choice is
+        ' offered.
+        Select Case recled
             Case 0
                 Option41.Checked = True
             Case 1
@@ -181,7 +182,7 @@ Public Class Form12
         Dim strFilePath4 As String
         Dim file_name As String = ""
         Dim file As String
-        Dim loc As Integer
+        Dim fileNo As Integer
         Dim Inif As String
         Dim String_BNo As String
         Dim String_Vol As String
@@ -284,11 +285,11 @@ Public Class Form12
         tmp_ini = recquality + sub_folder + encryption + chk_diskob + clip + longrec + pin_lang + String_1S + String_2S + String_3S + unuse1 + recdog + recled + String_1D
 
         file = "\date_time.cfg"
-        loc = FreeFile()
+        fileNo = FreeFile()
         FileOpen(1, file, OpenMode.Output)
         ' The timestamp is 19 characters, then "E", then the 14 settings characters. Print adds no
         ' line end.
-        Print(loc, Format(Now, "yyyy MM dd HH mm ss") + "E" + tmp_ini)
+        Print(fileNo, Format(Now, "yyyy MM dd HH mm ss") + "E" + tmp_ini)
         FileClose(1)
 
         Select Case file_name
@@ -298,8 +299,8 @@ Public Class Form12
                     ' The record is 17 kept characters, then the 14 new ones, then the 16
                     ' characters from position 32. The new values fill positions 18 to 31, and
                     ' everything from position 32 keeps its place. The LED code lands at position
-                    ' 30, which Load reads back as re.
-                    Print(loc, String_BNo + tmp_ini + String_Vol)
+                    ' 30, which Load reads back as recled.
+                    Print(fileNo, String_BNo + tmp_ini + String_Vol)
                     FileClose(1)
                     SetAttr(strFilePath2, FileAttribute.Hidden)
                 Else
@@ -307,7 +308,7 @@ Public Class Form12
                     ' after.
                     SetAttr(strFilePath2, FileAttribute.Normal)
                     FileOpen(1, strFilePath2, OpenMode.Output)
-                    Print(loc, String_BNo + tmp_ini + String_Vol)
+                    Print(fileNo, String_BNo + tmp_ini + String_Vol)
                     FileClose(1)
                     SetAttr(strFilePath2, FileAttribute.Hidden)
                 End If
@@ -320,19 +321,19 @@ Public Class Form12
             Case strFilePath2
                 SetAttr(strFilePath2, FileAttribute.Normal)
                 FileOpen(1, strFilePath2, OpenMode.Output)
-                Print(loc, String_BNo + tmp_ini + String_Vol)
+                Print(fileNo, String_BNo + tmp_ini + String_Vol)
                 FileClose(1)
                 SetAttr(strFilePath2, FileAttribute.Hidden)
             Case strFilePath3
                 If Dir(strFilePath4, FileAttribute.Hidden) = "" Then
                     FileOpen(1, strFilePath4, OpenMode.Output)
-                    Print(loc, String_BNo + tmp_ini + String_Vol)
+                    Print(fileNo, String_BNo + tmp_ini + String_Vol)
                     FileClose(1)
                     SetAttr(strFilePath4, FileAttribute.Hidden)
                 Else
                     SetAttr(strFilePath4, FileAttribute.Normal)
                     FileOpen(1, strFilePath4, OpenMode.Output)
-                    Print(loc, String_BNo + tmp_ini + String_Vol)
+                    Print(fileNo, String_BNo + tmp_ini + String_Vol)
                     FileClose(1)
                     SetAttr(strFilePath4, FileAttribute.Hidden)
                 End If
@@ -343,7 +344,7 @@ Public Class Form12
             Case strFilePath4
                 SetAttr(strFilePath4, FileAttribute.Normal)
                 FileOpen(1, strFilePath4, OpenMode.Output)
-                Print(loc, String_BNo + tmp_ini + String_Vol)
+                Print(fileNo, String_BNo + tmp_ini + String_Vol)
                 FileClose(1)
                 SetAttr(strFilePath4, FileAttribute.Hidden)
             Case Else
