@@ -39,7 +39,7 @@ Public Class Form11
         Dim read_vos_lvl As String
         Dim read_vos_use As String
         Dim read_recled As String
-        Dim conv_in As String
+        Dim read_version As String
 
         '############
         '# File Create
@@ -81,7 +81,7 @@ Public Class Form11
         ' The first line is a fixed-column record read with 1-based Mid. Positions 3, 4, 10 and 15
         ' say which options the device supports. Positions 18, 19, 25 and 30 hold the current
         ' values. Characters 33 to 47 are shown in TextBox1.
-        conv_in = Mid(Read_String, 33, 15)
+        read_version = Mid(Read_String, 33, 15)
         read_voice = Mid(Read_String, 3, 1)
         use_vos_lvl = Mid(Read_String, 4, 1)
         use_vos = Mid(Read_String, 10, 1)
@@ -93,7 +93,7 @@ Public Class Form11
 
 
         FileClose(1)
-        TextBox1.Text = conv_in
+        TextBox1.Text = read_version
 
 
         ' Values 0 to 7 hide the quality buttons the device lacks. Values 8 and 9 only grey them

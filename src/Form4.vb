@@ -93,11 +93,11 @@ Public Class Form4
         aa = LineInput(1)
 
         Dim a1, a2, a3, a4, a5, a6, a7, a8, a9, a10, a11, a12, a13, a14, a15, a16, a17, a18, a19, a20, a21, a22, a23, a24, a25, a26, a27, a28 As String
-        Dim filename As String
+        Dim version As String
         ' Only the first line is used. Characters 33-47 go to TextBox1. Positions 3-16 are
         ' per-model capability flags (a1..a14) and 18-31 the stored option values (a15..a28), one
         ' digit each. Position 17 is not read.
-        filename = Mid(aa, 33, 15)
+        version = Mid(aa, 33, 15)
         a1 = Mid(aa, 3, 1)
         a2 = Mid(aa, 4, 1)
         a3 = Mid(aa, 5, 1)
@@ -129,7 +129,7 @@ Public Class Form4
 
         FileClose(1)
 
-        TextBox1.Text = filename
+        TextBox1.Text = version
         ' Each flag is compared as text. A character with no matching Case shows the error, and
         ' End stops the application at once. Disabling an option does not clear its check: if the
         ' stored value below selects it, it stays selected and Button1 writes it.
@@ -441,14 +441,14 @@ Public Class Form4
             readfile = filechk1
         End If
 
-        Dim aa, filename As String
+        Dim aa, head As String
 
         FileOpen(1, readfile, OpenMode.Input)
 
         aa = LineInput(1)
 
         Dim b1, data, b3, b4, b5, b6, b7, b8, b9, b10, b11, b12, b13, b14, b15, b16 As String
-        filename = Mid(aa, 1, 17)
+        head = Mid(aa, 1, 17)
         data = Mid(aa, 32, 16)
         FileClose(1)
 
@@ -649,7 +649,7 @@ Public Class Form4
                     ' positions 18-31, then positions 32-47 unchanged: 17 + 14 + 16 = 47
                     ' characters. A read line shorter than 47 gives a shorter record, because Mid
                     ' returns only what exists.
-                    Print(freset, filename + b1 + data)
+                    Print(freset, head + b1 + data)
                     FileClose(1)
                     SetAttr(filechk2, FileAttribute.Hidden)
                 Else
@@ -657,7 +657,7 @@ Public Class Form4
                     ' is cleared before rewriting and restored after.
                     SetAttr(filechk2, FileAttribute.Normal)
                     FileOpen(1, filechk2, OpenMode.Output)
-                    Print(freset, filename + b1 + data)
+                    Print(freset, head + b1 + data)
                     FileClose(1)
                     SetAttr(filechk2, FileAttribute.Hidden)
                 End If
@@ -674,7 +674,7 @@ Public Class Form4
 
                 SetAttr(filechk2, FileAttribute.Normal)
                 FileOpen(1, filechk2, OpenMode.Output)
-                Print(freset, filename + b1 + data)
+                Print(freset, head + b1 + data)
                 FileClose(1)
                 SetAttr(filechk2, FileAttribute.Hidden)
 
@@ -682,13 +682,13 @@ Public Class Form4
 
                 If Dir(filechk4, FileAttribute.Hidden) = "" Then
                     FileOpen(1, filechk4, OpenMode.Output)
-                    Print(freset, filename + b1 + data)
+                    Print(freset, head + b1 + data)
                     FileClose(1)
                     SetAttr(filechk4, FileAttribute.Hidden)
                 Else
                     SetAttr(filechk4, FileAttribute.Normal)
                     FileOpen(1, filechk4, OpenMode.Output)
-                    Print(freset, filename + b1 + data)
+                    Print(freset, head + b1 + data)
                     FileClose(1)
                     SetAttr(filechk4, FileAttribute.Hidden)
                 End If
@@ -701,7 +701,7 @@ Public Class Form4
 
                 SetAttr(filechk4, FileAttribute.Normal)
                 FileOpen(1, filechk4, OpenMode.Output)
-                Print(freset, filename + b1 + data)
+                Print(freset, head + b1 + data)
                 FileClose(1)
                 SetAttr(filechk4, FileAttribute.Hidden)
             Case Else
